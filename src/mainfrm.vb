@@ -111,6 +111,7 @@ Public Class mainfrm
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
 
             Dim str As String = reader.ReadToEnd()
+            response.Close()
             ' One TinyURL call per link, in the order the links appear in the response.
             tinylinks.Add(str)
         Next
