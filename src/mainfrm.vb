@@ -79,9 +79,9 @@ Public Class mainfrm
         ' rather than this list.
         TxtURL.Lines = list.ToArray()
 
-        ' The whole box goes out as one my_url value, so several links reach the service joined by
-        ' line breaks.
-        Dim AgentURL As String = "https://transload.me/download2.php?my_url=" & TxtURL.Text.Trim() & "&session=101&prev=false"
+        ' The whole box goes out as one escaped my_url value, so several links reach the service joined
+        ' by line breaks and a link's own ? and & stay inside it.
+        Dim AgentURL As String = "https://transload.me/download2.php?my_url=" & Uri.EscapeDataString(TxtURL.Text.Trim()) & "&session=101&prev=false"
         Dim req As WebRequest
         req = Net.WebRequest.Create(AgentURL)
         Dim resp As HttpWebResponse = TryCast(req.GetResponse, HttpWebResponse)

@@ -61,7 +61,7 @@ Public Class JobTests
     Public Sub GenerateListsOneShortLinkPerLinkInOrder()
         Dim main = Smart_Leech.My.Forms.mainfrm
         main.TxtURL.Text = "http://one.example/a/first.zip" & vbCrLf & vbCrLf & "http://two.example/second.rar" & vbCrLf &
-            "  http://one.example/a/first.zip  " & vbCrLf & "http://three.example/third.7z"
+            "  http://one.example/a/first.zip  " & vbCrLf & "http://three.example/get.php?id=3&name=third.7z"
         ' The program's message loop runs the worker's completion on the UI thread, as this does.
         Dim testContext = Threading.SynchronizationContext.Current
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
@@ -69,7 +69,7 @@ Public Class JobTests
         Assert.True(WaitFor(Function() Smart_Leech.My.Forms.frmOut.Visible))
         Threading.SynchronizationContext.SetSynchronizationContext(testContext)
 
-        Assert.Equal({"http://one.example/a/first.zip", "http://two.example/second.rar", "http://three.example/third.7z"}, main.TxtURL.Lines)
+        Assert.Equal({"http://one.example/a/first.zip", "http://two.example/second.rar", "http://three.example/get.php?id=3&name=third.7z"}, main.TxtURL.Lines)
         Dim lines = Smart_Leech.My.Forms.frmOut.RichTextBox1.Lines
         Assert.Equal("Direct download links for URL's ", lines(0))
         Assert.Equal(New String("-"c, 74), lines(3))
@@ -78,7 +78,7 @@ Public Class JobTests
         ' Each short link leads, through the shortener and the leech service, to its own link's file.
         Assert.Equal("File first.zip, leeched from http://one.example/a/first.zip", Fetch(lines(4)))
         Assert.Equal("File second.rar, leeched from http://two.example/second.rar", Fetch(lines(5)))
-        Assert.Equal("File third.7z, leeched from http://three.example/third.7z", Fetch(lines(6)))
+        Assert.Equal("File get.php, leeched from http://three.example/get.php?id=3&name=third.7z", Fetch(lines(6)))
     End Sub
 
     Private Shared Function Fetch(shortLink As String) As String
