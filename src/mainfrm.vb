@@ -119,6 +119,10 @@ Public Class mainfrm
     Private Sub Bgw_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Bgw.RunWorkerCompleted
         ProgBar.Visible = False
         BtnGen.Visible = True
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         frmOut.RichTextBox1.Text = "Direct download links for URL's " + vbNewLine + "Use short link in download manager." + vbNewLine + "Share URL with your friends." + vbNewLine + "--------------------------------------------------------------------------"
         For Each url As String In tinylinks
             frmOut.RichTextBox1.Text = frmOut.RichTextBox1.Text + vbNewLine + url

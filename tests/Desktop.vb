@@ -22,6 +22,34 @@ Module Desktop
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
+    ''' <summary>Clicks Generate links on the main window and lets the forms work until the condition
+    ''' holds. The program's message loop runs the worker's completion on the UI thread, as this does.</summary>
+    Function GenerateUntil(condition As Func(Of Boolean)) As Boolean
+        Dim testContext = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Raise(Smart_Leech.My.Forms.mainfrm.BtnGen, "OnClick", EventArgs.Empty)
+        GenerateUntil = WaitFor(condition)
+        Threading.SynchronizationContext.SetSynchronizationContext(testContext)
+    End Function
+
+    ''' <summary>Does the action, closing the message box that it shows, and returns that box's caption.</summary>
+    Function CaptionOfBox(action As Action) As String
+        Dim caption As String = Nothing
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault()
+                                   If box IsNot Nothing AndAlso box.Modal Then
+                                       timer.Stop()
+                                       caption = box.Text
+                                       box.Close()
+                                   End If
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return caption
+    End Function
+
     Function FreePort() As Integer
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()

@@ -62,12 +62,7 @@ Public Class JobTests
         Dim main = Smart_Leech.My.Forms.mainfrm
         main.TxtURL.Text = "http://one.example/a/first.zip" & vbCrLf & vbCrLf & "http://two.example/second.rar" & vbCrLf &
             "  http://one.example/a/first.zip  " & vbCrLf & "http://three.example/get.php?id=3&name=third.7z"
-        ' The program's message loop runs the worker's completion on the UI thread, as this does.
-        Dim testContext = Threading.SynchronizationContext.Current
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        Raise(main.BtnGen, "OnClick", EventArgs.Empty)
-        Assert.True(WaitFor(Function() Smart_Leech.My.Forms.frmOut.Visible))
-        Threading.SynchronizationContext.SetSynchronizationContext(testContext)
+        Assert.True(GenerateUntil(Function() Smart_Leech.My.Forms.frmOut.Visible))
 
         Assert.Equal({"http://one.example/a/first.zip", "http://two.example/second.rar", "http://three.example/get.php?id=3&name=third.7z"}, main.TxtURL.Lines)
         Dim lines = Smart_Leech.My.Forms.frmOut.RichTextBox1.Lines
@@ -81,6 +76,21 @@ Public Class JobTests
         Assert.Equal("File get.php, leeched from http://three.example/get.php?id=3&name=third.7z", Fetch(lines(6)))
     End Sub
 
+    <Fact>
+    Public Sub GenerateWhenTheServiceFailsShowsTheErrorAndNoList()
+        Dim main = Smart_Leech.My.Forms.mainfrm
+        main.TxtURL.Text = "http://one.example/a/first.zip"
+        Smart_Leech.My.Forms.frmOut.Close()
+        Dim proxy = WebRequest.DefaultWebProxy
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & FreePort())
+        Try
+            Assert.Equal("Error!", CaptionOfBox(Sub() GenerateUntil(Function() Not main.Bgw.IsBusy)))
+        Finally
+            WebRequest.DefaultWebProxy = proxy
+        End Try
+        Assert.False(Smart_Leech.My.Forms.frmOut.Visible)
+    End Sub
+
     Private Shared Function Fetch(shortLink As String) As String
         Assert.Matches("^http://tinyurl\.com/\w+$", shortLink)
         Using client As New WebClient()
@@ -92,20 +102,7 @@ Public Class JobTests
     Public Sub GenerateWithAnEmptyBoxWarnsAndSendsNothing()
         Dim main = Smart_Leech.My.Forms.mainfrm
         main.TxtURL.Text = ""
-        Dim caption As String = Nothing
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms(Application.OpenForms.Count - 1)
-                                   If box.Modal Then
-                                       timer.Stop()
-                                       caption = box.Text
-                                       box.Close()
-                                   End If
-                               End Sub
-        timer.Start()
-        Raise(main.BtnGen, "OnClick", EventArgs.Empty)
-        timer.Dispose()
-        Assert.Equal("URL's Empty!", caption)
+        Assert.Equal("URL's Empty!", CaptionOfBox(Sub() Raise(main.BtnGen, "OnClick", EventArgs.Empty)))
         Assert.False(main.Bgw.IsBusy)
     End Sub
 
