@@ -50,9 +50,9 @@ Public Class mainfrm
                 frmad.Show()
             End If
             If stt = "0" Then
-                Dim d As String = MessageBox.Show("Smart Leech Not Available Now,We are so sorry about that" & vbNewLine & "For More Information Press OK", "Not Available", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-                ' OK returns 1. Cancel goes straight to exit.
-                If d = 1 Then
+                Dim d As DialogResult = MessageBox.Show("Smart Leech Not Available Now,We are so sorry about that" & vbNewLine & "For More Information Press OK", "Not Available", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                ' Cancel goes straight to exit.
+                If d = DialogResult.OK Then
                     Process.Start("http://syrito.example/smart-leech.html")
                 End If
                 End
