@@ -60,7 +60,7 @@ Public Class mainfrm
         Catch ex As Exception
             ' Any failure of the status check, including no network, ends the program whichever
             ' button is pressed.
-            MessageBox.Show(ex.Message.ToString, "Error!", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Error, MessageBoxDefaultButton.Button3)
+            MessageBox.Show(ex.Message, "Error!", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Error, MessageBoxDefaultButton.Button3)
             End
         End Try
     End Sub
@@ -101,7 +101,7 @@ Public Class mainfrm
 
         For Each url As String In urls
             ' Each link is escaped so its own ? and & stay inside the TinyURL url parameter.
-            Dim strreq As String = "http://tinyurl.com/api-create.php?url=" & Uri.EscapeDataString(url.ToString.Trim)
+            Dim strreq As String = "http://tinyurl.com/api-create.php?url=" & Uri.EscapeDataString(url.Trim)
             ' Create a request object   
             Dim request As WebRequest = WebRequest.Create(strreq)
 
